@@ -1,0 +1,3 @@
+Public Class form21
+    Inherits System.Windows.Forms.Form
+End Class
