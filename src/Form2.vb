@@ -1,6 +1,15 @@
 Partial Public Class Form2
     Inherits System.Windows.Forms.Form
 
+    ' guess is the upper-cased letter typed in TextBox1; word is the length of the hidden word and
+    ' letterzero to letternine its first to tenth characters; winner counts revealed positions and
+    ' guesses counts misses.
+    Dim guess As String
+    Dim word As Integer
+    Dim winner As Integer
+    Dim guesses As Integer
+    Dim letterzero, letterone, lettertwo, letterthree, letterfour, letterfive, lettersix, letterseven, lettereight, letternine As String
+
     ''' <summary>
     ''' Handles one guess from TextBox1. A new letter runs through ten separate position checks, one
     ''' per letter of the hidden word, and then a final check decides whether it was a miss. Because
@@ -1224,5 +1233,43 @@ Partial Public Class Form2
 
     End Sub
 
+    ''' <summary>
+    ''' Starts a round with the word that the other player typed in TextBox2.
+    ''' </summary>
+    Private Sub Button25_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button25.Click
+        word = Len(TextBox2.Text)
+        letterzero = UCase(Mid(TextBox2.Text, 1, 1))
+        letterone = UCase(Mid(TextBox2.Text, 2, 1))
+        lettertwo = UCase(Mid(TextBox2.Text, 3, 1))
+        letterthree = UCase(Mid(TextBox2.Text, 4, 1))
+        letterfour = UCase(Mid(TextBox2.Text, 5, 1))
+        letterfive = UCase(Mid(TextBox2.Text, 6, 1))
+        lettersix = UCase(Mid(TextBox2.Text, 7, 1))
+        letterseven = UCase(Mid(TextBox2.Text, 8, 1))
+        lettereight = UCase(Mid(TextBox2.Text, 9, 1))
+        letternine = UCase(Mid(TextBox2.Text, 10, 1))
+        'hide the figure again, the win and game-over branches left it visible
+        Label1.Visible = False
+        Label2.Visible = False
+        Label3.Visible = False
+        Label16.Visible = False
+        Label17.Visible = False
+        Button1.Visible = False
+        Button2.Visible = False
+        Button3.Visible = False
+        Button4.Visible = False
+        Button5.Visible = False
+        Button6.Visible = False
+        Button7.Visible = False
+        Button8.Visible = False
+        Button9.Visible = False
+        Button10.Visible = False
+        Button11.Visible = False
+        Button12.Visible = False
+        Button13.Visible = False
+        Button14.Visible = False
+        AcceptButton = Button26
+        TextBox1.Focus()
+    End Sub
 
 End Class
