@@ -2,9 +2,8 @@ Imports VB = Microsoft.VisualBasic
 Imports System.Data.OleDb
 Partial Public Class form20
     'when you run this, you get two targets
-    Private Declare Function sndPlaySound Lib "winmm.dll" Alias "sndPlaySoundA" (ByVal lpszSoundName As String, ByVal uFlags As Long) As Long
     'this is to include wav sounds
-    Dim cursor1 As New Cursor("C:\WINDOWS\Bullseye.cur")
+    Dim cursor1 As New Cursor(Application.StartupPath & "\Bullseye.cur")
     Dim count1 As Integer
     Dim count2 As Integer
     ''' <summary>
@@ -23,7 +22,7 @@ Partial Public Class form20
 
     Public Sub hit(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label1.DoubleClick, Label2.DoubleClick, Label1.Click, Label2.Click
         Dim explode As String
-        explode = "C:\WINDOWS\EXPLODE.wav"
+        explode = Application.StartupPath & "\EXPLODE.wav"
         ' Flag 1 plays asynchronously, so input keeps flowing while the sound plays.
         sndPlaySound(explode, 1)
         'plays sound effect for every hit
@@ -101,7 +100,7 @@ Partial Public Class form20
         'when you shoot your gun, a sound effect is played!
         shots += 1
         Dim laser As String
-        laser = "C:\WINDOWS\LASER.wav"
+        laser = Application.StartupPath & "\LASER.wav"
         sndPlaySound(laser, 1)
         'when the shots fired on the form by the shooting player area equals 15, game over...
         If shots = 15 Then
