@@ -36,10 +36,10 @@ Friend Class Boxes
         Next
     End Sub
 
-    ''' <summary>Lets the program's own timers run for the given time.</summary>
-    Friend Sub Wait(milliseconds As Integer)
+    ''' <summary>Lets the program's own timers run for the given time, or until a box is seen.</summary>
+    Friend Sub Wait(milliseconds As Integer, Optional untilSeen As Boolean = False)
         Dim clock = Stopwatch.StartNew()
-        While clock.ElapsedMilliseconds < milliseconds
+        While clock.ElapsedMilliseconds < milliseconds AndAlso Not (untilSeen AndAlso Seen.Count > 0)
             Application.DoEvents()
             Threading.Thread.Sleep(10)
         End While

@@ -4,7 +4,7 @@ Public Class HangmanTests
     Private Shared Function OpenHangman(launcher As Form15, boxes As Boxes) As Form2
         launcher.Show()
         launcher.MenuItem3.PerformClick()
-        boxes.Wait(700)
+        boxes.Wait(5000, untilSeen:=True)
         boxes.Seen.Clear()
         Return CType(launcher.MdiChildren.Last(), Form2)
     End Function
@@ -127,7 +127,8 @@ Public Class HangmanTests
         Using boxes As New Boxes, launcher As New Form15
             launcher.Show()
             launcher.MenuItem3.PerformClick()
-            boxes.Wait(1500)
+            boxes.Wait(5000, untilSeen:=True)
+            boxes.Wait(1000)
             Assert.Equal({"ONLY USE LETTERS: DO NOT USE NUMBERS OR SYMBOLS!"}, boxes.Seen)
         End Using
     End Sub
