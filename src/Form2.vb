@@ -1142,7 +1142,6 @@ Partial Public Class Form2
                                     Case 8
                                         MessageBox.Show("The word was: " & letterzero & letterone & lettertwo & letterthree & letterfour & letterfive & lettersix & letterseven, "GAME OVER")
                                     Case 9
-                                        Label4.Text = guess
                                         MessageBox.Show("The word was: " & letterzero & letterone & lettertwo & letterthree & letterfour & letterfive & lettersix & letterseven & lettereight, "GAME OVER")
                                     Case 10
                                         MessageBox.Show("The word was: " & letterzero & letterone & lettertwo & letterthree & letterfour & letterfive & lettersix & letterseven & lettereight & letternine, "GAME OVER")

@@ -129,20 +129,20 @@ Partial Public Class form20
     End Sub
 
     ''' <summary>
-    ''' Left is the form's screen position, so placement moves with the form: width 600 at Left 100
-    ''' puts Label1 at 200 and Label2 at 168; height 400 and a 32-pixel label give top 168.
+    ''' The targets start side by side in the middle of the form: width 600 puts Label1 at 300 and
+    ''' Label2 at 268; height 400 and a 32-pixel label give top 168.
     ''' </summary>
     Private Sub form20_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         'on start up form pops up to user
         'set value for level for starting up
-        Label1.Left = 0.5 * Me.Width - Left
+        Label1.Left = 0.5 * Me.Width
         Label1.Top = Me.Height - 0.5 * Me.Height - Label1.Height
-        Label2.Left = 0.5 * Me.Width - Left - 32
+        Label2.Left = 0.5 * Me.Width - 32
         Label2.Top = Me.Height - 0.5 * Me.Height - Label1.Height
         Me.Cursor = cursor1
-        ' Converted to Integer, so the answer must be a number; it is the pixels moved per key
-        ' press.
-        level = InputBox("To move the targets: use the a, s, x, and z keys! Enter level: ", "Level")
+        ' Val reads the number that the answer starts with; a cancelled or non-numeric answer gives
+        ' 0. It is the pixels moved per key press.
+        level = Val(InputBox("To move the targets: use the a, s, x, and z keys! Enter level: ", "Level"))
     End Sub
 
 
@@ -156,12 +156,12 @@ Partial Public Class form20
         count2 = 0
         Label1.BackColor = Color.Red
         Label2.BackColor = Color.Blue
-        Label1.Left = 0.5 * Me.Width - Left
+        Label1.Left = 0.5 * Me.Width
         Label1.Top = Me.Height - 0.5 * Me.Height - Label1.Height
-        Label2.Left = 0.5 * Me.Width - Left - 32
+        Label2.Left = 0.5 * Me.Width - 32
         Label2.Top = Me.Height - 0.5 * Me.Height - Label1.Height
         Me.Cursor = cursor1
-        level = InputBox("Enter level: ", "Level")
+        level = Val(InputBox("Enter level: ", "Level"))
         'levels inputed here
     End Sub
 End Class

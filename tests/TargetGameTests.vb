@@ -1,8 +1,8 @@
 Public Class TargetGameTests
 
     ''' <summary>Opens the target game from the launcher's menu 4; the level box is answered with level.</summary>
-    Private Shared Function OpenTargetGame(launcher As Form15, boxes As Boxes, level As Integer) As form20
-        boxes.Answer = level.ToString()
+    Private Shared Function OpenTargetGame(launcher As Form15, boxes As Boxes, level As String) As form20
+        boxes.Answer = level
         launcher.Show()
         launcher.MenuItem7.PerformClick()
         Return CType(launcher.MdiChildren.Last(), form20)
@@ -23,9 +23,17 @@ Public Class TargetGameTests
     <Fact>
     Public Sub OpensWithBothTargetsInTheMiddleAndAsksTheLevel()
         Using boxes As New Boxes, launcher As New Form15
+            Dim unmoved = OpenTargetGame(launcher, boxes, "")
+            Dim before = unmoved.Label1.Location
+            Press(unmoved, "a")
+            Assert.Equal(before, unmoved.Label1.Location)
+            boxes.Seen.Clear()
+
+            ' The second game opens cascaded, away from the container's left edge.
             Dim game = OpenTargetGame(launcher, boxes, 5)
             Assert.Equal({"Level: 5"}, boxes.Seen)
-            Assert.Equal(CInt(0.5 * game.Width - game.Left), game.Label1.Left)
+            Assert.True(game.Left > 0)
+            Assert.Equal(CInt(0.5 * game.Width), game.Label1.Left)
             Assert.Equal(game.Label1.Left - 32, game.Label2.Left)
             Assert.Equal(CInt(game.Height / 2 - 32), game.Label1.Top)
             Assert.Equal(game.Label1.Top, game.Label2.Top)
@@ -97,6 +105,7 @@ Public Class TargetGameTests
             Press(game, "za\")
             Shoot(game, 15)
             boxes.Answer = "9"
+            game.Left += 60
             game.Button1.PerformClick()
             Assert.Equal("Level: 9", boxes.Seen.Last())
             Assert.False(game.Button1.Visible)
@@ -108,6 +117,12 @@ Public Class TargetGameTests
             boxes.Seen.Clear()
             Shoot(game, 14)
             Assert.Empty(boxes.Seen)
+
+            Shoot(game, 1)
+            boxes.Answer = "none"
+            game.Button1.PerformClick()
+            Press(game, "x")
+            Assert.Equal(start, {game.Label1.Location, game.Label2.Location})
         End Using
     End Sub
 
