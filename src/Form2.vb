@@ -84,7 +84,7 @@ Partial Public Class Form2
                         ' click, and the win needs all positions filled, so no later block can
                         ' match again after the reset. The same test and reset are repeated after
                         ' each of the ten blocks and have to be kept alike.
-                        If winner = CDbl(word) Then
+                        If winner = word Then
                             MessageBox.Show("YOU WIN!", "WINNER")
                             ' Both counters go back to 0, so the next word starts with no misses
                             ' and no revealed positions.
@@ -204,7 +204,7 @@ Partial Public Class Form2
                                 Label5.Text = guess
                                 winner = winner + 1
                         End Select
-                        If winner = CDbl(word) Then
+                        If winner = word Then
                             MessageBox.Show("YOU WIN!", "WINNER")
                             guesses = 0
                             winner = 0
@@ -313,7 +313,7 @@ Partial Public Class Form2
                                 Label6.Text = guess
                                 winner = winner + 1
                         End Select
-                        If winner = CDbl(word) Then
+                        If winner = word Then
                             MessageBox.Show("YOU WIN!", "WINNER")
                             guesses = 0
                             winner = 0
@@ -419,7 +419,7 @@ Partial Public Class Form2
                                 Label7.Text = guess
                                 winner = winner + 1
                         End Select
-                        If winner = CDbl(word) Then
+                        If winner = word Then
                             MessageBox.Show("YOU WIN!", "WINNER")
                             guesses = 0
                             winner = 0
@@ -522,7 +522,7 @@ Partial Public Class Form2
                                 Label8.Text = guess
                                 winner = winner + 1
                         End Select
-                        If winner = CDbl(word) Then
+                        If winner = word Then
                             MessageBox.Show("YOU WIN!", "WINNER")
                             guesses = 0
                             winner = 0
@@ -622,7 +622,7 @@ Partial Public Class Form2
                                 Label9.Text = guess
                                 winner = winner + 1
                         End Select
-                        If winner = CDbl(word) Then
+                        If winner = word Then
                             MessageBox.Show("YOU WIN!", "WINNER")
                             guesses = 0
                             winner = 0
@@ -719,7 +719,7 @@ Partial Public Class Form2
                                 Label10.Text = guess
                                 winner = winner + 1
                         End Select
-                        If winner = CDbl(word) Then
+                        If winner = word Then
                             MessageBox.Show("YOU WIN!", "WINNER")
                             guesses = 0
                             winner = 0
@@ -813,7 +813,7 @@ Partial Public Class Form2
                                 Label11.Text = guess
                                 winner = winner + 1
                         End Select
-                        If winner = CDbl(word) Then
+                        If winner = word Then
                             MessageBox.Show("YOU WIN!", "WINNER")
                             guesses = 0
                             winner = 0
@@ -904,7 +904,7 @@ Partial Public Class Form2
                                 Label12.Text = guess
                                 winner = winner + 1
                         End Select
-                        If winner = CDbl(word) Then
+                        If winner = word Then
                             MessageBox.Show("YOU WIN!", "WINNER")
                             guesses = 0
                             winner = 0
@@ -989,7 +989,7 @@ Partial Public Class Form2
                         '##################################################   
                         Label13.Text = guess
                         winner = winner + 1
-                        If winner = CDbl(word) Then
+                        If winner = word Then
                             MessageBox.Show("YOU WIN!", "WINNER")
                             guesses = 0
                             winner = 0
