@@ -1,13 +1,13 @@
 Partial Public Class Form2
     Inherits System.Windows.Forms.Form
 
-    ' guess is the upper-cased letter typed in TextBox1; word is the length of the hidden word and
-    ' letterzero to letternine its first to tenth characters; winner counts revealed positions and
-    ' guesses counts misses.
+    ' guess is the upper-cased letter typed in TextBox1; wordLength is the length of the hidden word
+    ' and letterzero to letternine its first to tenth characters; revealed counts the positions
+    ' shown and misses counts wrong guesses.
     Dim guess As String
-    Dim word As Integer
-    Dim winner As Integer
-    Dim guesses As Integer
+    Dim wordLength As Integer
+    Dim revealed As Integer
+    Dim misses As Integer
     Dim letterzero, letterone, lettertwo, letterthree, letterfour, letterfive, lettersix, letterseven, lettereight, letternine As String
 
     ''' <summary>
@@ -22,7 +22,7 @@ Partial Public Class Form2
         guess = UCase(TextBox1.Text)
         Select Case guess
             ' Label4 to Label13 hold revealed letters and Label19 to Label28 hold missed letters,
-            ' so a letter already placed in either set matches here. This check keeps winner from
+            ' so a letter already placed in either set matches here. This check keeps revealed from
             ' counting the same position twice and keeps a repeated miss from drawing another
             ' part.
             Case Label4.Text, Label5.Text, Label6.Text, Label7.Text, Label8.Text, Label9.Text, Label10.Text, Label11.Text, Label12.Text, Label13.Text, Label19.Text, Label20.Text, Label21.Text, Label22.Text, Label23.Text, Label24.Text, Label25.Text, Label26.Text, Label27.Text, Label28.Text
@@ -31,52 +31,52 @@ Partial Public Class Form2
                 MessageBox.Show("You have already used this letter.", "ALREADY USED")
             Case Else
                 Select Case guess
-                    ' letterzero to letternine hold the hidden word one character each, and word
-                    ' acts as its length: the game-over message joins exactly the first word of
-                    ' them.
+                    ' letterzero to letternine hold the hidden word one character each, and
+                    ' wordLength is its length: the game-over message joins exactly the first
+                    ' wordLength of them.
                     Case letterzero
                         '##################################################
                         'CHECK FOR LETTER IN SPECIFIC WORD
                         '##################################################   
-                        Select Case word
-                            ' The word is centred across the ten slots Label4 to Label13. The
-                            ' first letter goes to Label(8 - (word - 1) \ 2) and each later letter
-                            ' one slot to the right. For word = 5 that is 8 - 2 = 6, so the
-                            ' letters fill Label6 to Label10; for word = 10 they fill Label4 to
-                            ' Label13. Every position block below follows this rule, so a layout
+                        Select Case wordLength
+                            ' The word is centred across the ten slots Label4 to Label13. The first
+                            ' letter goes to Label(8 - (wordLength - 1) \ 2) and each later letter
+                            ' one slot to the right. For wordLength = 5 that is 8 - 2 = 6, so the
+                            ' letters fill Label6 to Label10; for wordLength = 10 they fill Label4
+                            ' to Label13. Every position block below follows this rule, so a layout
                             ' change has to be made in all of them.
                             Case 1
                                 Label8.Text = guess
-                                ' winner counts revealed positions, not distinct letters, so a
+                                ' revealed counts positions, not distinct letters, so a
                                 ' letter found at two positions adds 2 during one click.
-                                winner = winner + 1
+                                revealed = revealed + 1
                             Case 2
                                 Label8.Text = guess
-                                winner = winner + 1
+                                revealed = revealed + 1
                             Case 3
                                 Label7.Text = guess
-                                winner = winner + 1
+                                revealed = revealed + 1
                             Case 4
                                 Label7.Text = guess
-                                winner = winner + 1
+                                revealed = revealed + 1
                             Case 5
                                 Label6.Text = guess
-                                winner = winner + 1
+                                revealed = revealed + 1
                             Case 6
                                 Label6.Text = guess
-                                winner = winner + 1
+                                revealed = revealed + 1
                             Case 7
                                 Label5.Text = guess
-                                winner = winner + 1
+                                revealed = revealed + 1
                             Case 8
                                 Label5.Text = guess
-                                winner = winner + 1
+                                revealed = revealed + 1
                             Case 9
                                 Label4.Text = guess
-                                winner = winner + 1
+                                revealed = revealed + 1
                             Case 10
                                 Label4.Text = guess
-                                winner = winner + 1
+                                revealed = revealed + 1
                         End Select
                         ' The win test runs after every revealed position, not once per click.
                         ' With a repeated letter it fires in the block of that letter's last
@@ -84,12 +84,12 @@ Partial Public Class Form2
                         ' click, and the win needs all positions filled, so no later block can
                         ' match again after the reset. The same test and reset are repeated after
                         ' each of the ten blocks and have to be kept alike.
-                        If winner = word Then
+                        If revealed = wordLength Then
                             MessageBox.Show("YOU WIN!", "WINNER")
                             ' Both counters go back to 0, so the next word starts with no misses
                             ' and no revealed positions.
-                            guesses = 0
-                            winner = 0
+                            misses = 0
+                            revealed = 0
                             Button25.Focus()
                             ' AcceptButton makes Enter press Button25 anywhere on the form, and
                             ' focus moves there too.
@@ -173,41 +173,41 @@ Partial Public Class Form2
                         '##################################################
                         'CHECK FOR LETTER IN SPECIFIC WORD
                         '##################################################   
-                        Select Case word
-                            ' A second letter exists only for word 2 and up. For word = 2 the
-                            ' first letter is at Label8, so this one lands at Label9.
+                        Select Case wordLength
+                            ' A second letter exists only for words of 2 and up. For wordLength = 2
+                            ' the first letter is at Label8, so this one lands at Label9.
                             Case 2
                                 Label9.Text = guess
-                                winner = winner + 1
+                                revealed = revealed + 1
                             Case 3
                                 Label8.Text = guess
-                                winner = winner + 1
+                                revealed = revealed + 1
                             Case 4
                                 Label8.Text = guess
-                                winner = winner + 1
+                                revealed = revealed + 1
                             Case 5
                                 Label7.Text = guess
-                                winner = winner + 1
+                                revealed = revealed + 1
                             Case 6
                                 Label7.Text = guess
-                                winner = winner + 1
+                                revealed = revealed + 1
                             Case 7
                                 Label6.Text = guess
-                                winner = winner + 1
+                                revealed = revealed + 1
                             Case 8
                                 Label6.Text = guess
-                                winner = winner + 1
+                                revealed = revealed + 1
                             Case 9
                                 Label5.Text = guess
-                                winner = winner + 1
+                                revealed = revealed + 1
                             Case 10
                                 Label5.Text = guess
-                                winner = winner + 1
+                                revealed = revealed + 1
                         End Select
-                        If winner = word Then
+                        If revealed = wordLength Then
                             MessageBox.Show("YOU WIN!", "WINNER")
-                            guesses = 0
-                            winner = 0
+                            misses = 0
+                            revealed = 0
                             Button25.Focus()
                             AcceptButton = Button25
                             TextBox1.Clear()
@@ -285,38 +285,38 @@ Partial Public Class Form2
                         '##################################################
                         'CHECK FOR LETTER IN SPECIFIC WORD
                         '##################################################   
-                        Select Case word
-                            ' Third letter, words of 3 and up. For word = 3 the letters sit at
+                        Select Case wordLength
+                            ' Third letter, words of 3 and up. For wordLength = 3 the letters sit at
                             ' Label7, Label8 and Label9.
                             Case 3
                                 Label9.Text = guess
-                                winner = winner + 1
+                                revealed = revealed + 1
                             Case 4
                                 Label9.Text = guess
-                                winner = winner + 1
+                                revealed = revealed + 1
                             Case 5
                                 Label8.Text = guess
-                                winner = winner + 1
+                                revealed = revealed + 1
                             Case 6
                                 Label8.Text = guess
-                                winner = winner + 1
+                                revealed = revealed + 1
                             Case 7
                                 Label7.Text = guess
-                                winner = winner + 1
+                                revealed = revealed + 1
                             Case 8
                                 Label7.Text = guess
-                                winner = winner + 1
+                                revealed = revealed + 1
                             Case 9
                                 Label6.Text = guess
-                                winner = winner + 1
+                                revealed = revealed + 1
                             Case 10
                                 Label6.Text = guess
-                                winner = winner + 1
+                                revealed = revealed + 1
                         End Select
-                        If winner = word Then
+                        If revealed = wordLength Then
                             MessageBox.Show("YOU WIN!", "WINNER")
-                            guesses = 0
-                            winner = 0
+                            misses = 0
+                            revealed = 0
                             Button25.Focus()
                             AcceptButton = Button25
                             TextBox1.Clear()
@@ -394,35 +394,35 @@ Partial Public Class Form2
                         '##################################################
                         'CHECK FOR LETTER IN SPECIFIC WORD
                         '##################################################   
-                        Select Case word
-                            ' Fourth letter, words of 4 and up. word = 4 starts at Label7, so this
-                            ' one is Label10.
+                        Select Case wordLength
+                            ' Fourth letter, words of 4 and up. wordLength = 4 starts at Label7, so
+                            ' this one is Label10.
                             Case 4
                                 Label10.Text = guess
-                                winner = winner + 1
+                                revealed = revealed + 1
                             Case 5
                                 Label9.Text = guess
-                                winner = winner + 1
+                                revealed = revealed + 1
                             Case 6
                                 Label9.Text = guess
-                                winner = winner + 1
+                                revealed = revealed + 1
                             Case 7
                                 Label8.Text = guess
-                                winner = winner + 1
+                                revealed = revealed + 1
                             Case 8
                                 Label8.Text = guess
-                                winner = winner + 1
+                                revealed = revealed + 1
                             Case 9
                                 Label7.Text = guess
-                                winner = winner + 1
+                                revealed = revealed + 1
                             Case 10
                                 Label7.Text = guess
-                                winner = winner + 1
+                                revealed = revealed + 1
                         End Select
-                        If winner = word Then
+                        If revealed = wordLength Then
                             MessageBox.Show("YOU WIN!", "WINNER")
-                            guesses = 0
-                            winner = 0
+                            misses = 0
+                            revealed = 0
                             Button25.Focus()
                             AcceptButton = Button25
                             TextBox1.Clear()
@@ -500,32 +500,32 @@ Partial Public Class Form2
                         '##################################################
                         'CHECK FOR LETTER IN SPECIFIC WORD
                         '##################################################   
-                        Select Case word
-                            ' Fifth letter, words of 5 and up. word = 5 and word = 6 both start at
-                            ' Label6, putting this letter at Label10.
+                        Select Case wordLength
+                            ' Fifth letter, words of 5 and up. wordLength = 5 and wordLength = 6
+                            ' both start at Label6, putting this letter at Label10.
                             Case 5
                                 Label10.Text = guess
-                                winner = winner + 1
+                                revealed = revealed + 1
                             Case 6
                                 Label10.Text = guess
-                                winner = winner + 1
+                                revealed = revealed + 1
                             Case 7
                                 Label9.Text = guess
-                                winner = winner + 1
+                                revealed = revealed + 1
                             Case 8
                                 Label9.Text = guess
-                                winner = winner + 1
+                                revealed = revealed + 1
                             Case 9
                                 Label8.Text = guess
-                                winner = winner + 1
+                                revealed = revealed + 1
                             Case 10
                                 Label8.Text = guess
-                                winner = winner + 1
+                                revealed = revealed + 1
                         End Select
-                        If winner = word Then
+                        If revealed = wordLength Then
                             MessageBox.Show("YOU WIN!", "WINNER")
-                            guesses = 0
-                            winner = 0
+                            misses = 0
+                            revealed = 0
                             Button25.Focus()
                             AcceptButton = Button25
                             TextBox1.Clear()
@@ -603,29 +603,29 @@ Partial Public Class Form2
                         '##################################################
                         'CHECK FOR LETTER IN SPECIFIC WORD
                         '##################################################   
-                        Select Case word
-                            ' Sixth letter, words of 6 and up. word = 6 starts at Label6, so the
-                            ' sixth letter ends at Label11.
+                        Select Case wordLength
+                            ' Sixth letter, words of 6 and up. wordLength = 6 starts at Label6, so
+                            ' the sixth letter ends at Label11.
                             Case 6
                                 Label11.Text = guess
-                                winner = winner + 1
+                                revealed = revealed + 1
                             Case 7
                                 Label10.Text = guess
-                                winner = winner + 1
+                                revealed = revealed + 1
                             Case 8
                                 Label10.Text = guess
-                                winner = winner + 1
+                                revealed = revealed + 1
                             Case 9
                                 Label9.Text = guess
-                                winner = winner + 1
+                                revealed = revealed + 1
                             Case 10
                                 Label9.Text = guess
-                                winner = winner + 1
+                                revealed = revealed + 1
                         End Select
-                        If winner = word Then
+                        If revealed = wordLength Then
                             MessageBox.Show("YOU WIN!", "WINNER")
-                            guesses = 0
-                            winner = 0
+                            misses = 0
+                            revealed = 0
                             Button25.Focus()
                             AcceptButton = Button25
                             TextBox1.Clear()
@@ -703,26 +703,26 @@ Partial Public Class Form2
                         '##################################################
                         'CHECK FOR LETTER IN SPECIFIC WORD
                         '##################################################   
-                        Select Case word
-                            ' Seventh letter, words of 7 and up. word = 7 starts at Label5, so
+                        Select Case wordLength
+                            ' Seventh letter, words of 7 and up. wordLength = 7 starts at Label5, so
                             ' this letter is at Label11.
                             Case 7
                                 Label11.Text = guess
-                                winner = winner + 1
+                                revealed = revealed + 1
                             Case 8
                                 Label11.Text = guess
-                                winner = winner + 1
+                                revealed = revealed + 1
                             Case 9
                                 Label10.Text = guess
-                                winner = winner + 1
+                                revealed = revealed + 1
                             Case 10
                                 Label10.Text = guess
-                                winner = winner + 1
+                                revealed = revealed + 1
                         End Select
-                        If winner = word Then
+                        If revealed = wordLength Then
                             MessageBox.Show("YOU WIN!", "WINNER")
-                            guesses = 0
-                            winner = 0
+                            misses = 0
+                            revealed = 0
                             Button25.Focus()
                             AcceptButton = Button25
                             TextBox1.Clear()
@@ -800,23 +800,23 @@ Partial Public Class Form2
                         '##################################################
                         'CHECK FOR LETTER IN SPECIFIC WORD
                         '##################################################   
-                        Select Case word
-                            ' Eighth letter, words of 8 and up. word = 8 starts at Label5 and ends
-                            ' here at Label12.
+                        Select Case wordLength
+                            ' Eighth letter, words of 8 and up. wordLength = 8 starts at Label5 and
+                            ' ends here at Label12.
                             Case 8
                                 Label12.Text = guess
-                                winner = winner + 1
+                                revealed = revealed + 1
                             Case 9
                                 Label11.Text = guess
-                                winner = winner + 1
+                                revealed = revealed + 1
                             Case 10
                                 Label11.Text = guess
-                                winner = winner + 1
+                                revealed = revealed + 1
                         End Select
-                        If winner = word Then
+                        If revealed = wordLength Then
                             MessageBox.Show("YOU WIN!", "WINNER")
-                            guesses = 0
-                            winner = 0
+                            misses = 0
+                            revealed = 0
                             Button25.Focus()
                             AcceptButton = Button25
                             TextBox1.Clear()
@@ -894,20 +894,20 @@ Partial Public Class Form2
                         '##################################################
                         'CHECK FOR LETTER IN SPECIFIC WORD
                         '##################################################   
-                        Select Case word
-                            ' Ninth letter, words of 9 and up. word = 9 and word = 10 both start
-                            ' at Label4, so this letter is at Label12 for both.
+                        Select Case wordLength
+                            ' Ninth letter, words of 9 and up. wordLength = 9 and wordLength = 10
+                            ' both start at Label4, so this letter is at Label12 for both.
                             Case 9
                                 Label12.Text = guess
-                                winner = winner + 1
+                                revealed = revealed + 1
                             Case 10
                                 Label12.Text = guess
-                                winner = winner + 1
+                                revealed = revealed + 1
                         End Select
-                        If winner = word Then
+                        If revealed = wordLength Then
                             MessageBox.Show("YOU WIN!", "WINNER")
-                            guesses = 0
-                            winner = 0
+                            misses = 0
+                            revealed = 0
                             Button25.Focus()
                             AcceptButton = Button25
                             TextBox1.Clear()
@@ -981,18 +981,18 @@ Partial Public Class Form2
                 End Select
                 '*************************************************
                 Select Case guess
-                    ' A tenth letter exists only for word = 10, whose layout ends at Label13, so
-                    ' this block writes there directly without a Select on word.
+                    ' A tenth letter exists only for wordLength = 10, whose layout ends at Label13,
+                    ' so this block writes there directly without a Select on wordLength.
                     Case letternine
                         '##################################################
                         'CHECK FOR LETTER IN SPECIFIC WORD
                         '##################################################   
                         Label13.Text = guess
-                        winner = winner + 1
-                        If winner = word Then
+                        revealed = revealed + 1
+                        If revealed = wordLength Then
                             MessageBox.Show("YOU WIN!", "WINNER")
-                            guesses = 0
-                            winner = 0
+                            misses = 0
+                            revealed = 0
                             Button25.Focus()
                             AcceptButton = Button25
                             TextBox1.Clear()
@@ -1073,11 +1073,11 @@ Partial Public Class Form2
                         '##################################################
                         'WRONG GUESS
                         '##################################################
-                        guesses = guesses + 1
-                        ' guesses is the miss count, 1 to 10. The nth miss draws the next part and
+                        misses = misses + 1
+                        ' misses is the miss count, 1 to 10. The nth miss draws the next part and
                         ' writes the letter to Label(18 + n), so the third miss lands in Label21.
                         ' Those slots feed the already-used check at the top.
-                        Select Case guesses
+                        Select Case misses
                             Case 1
                                 ' The first miss shows four parts at once.
                                 Button1.Visible = True
@@ -1116,7 +1116,7 @@ Partial Public Class Form2
                                 Label3.Visible = True
                                 Label27.Text = guess
                             ' The tenth miss is the last. After the final part is drawn, the word
-                            ' is shown and the game is reset in the same click, so guesses never
+                            ' is shown and the game is reset in the same click, so misses never
                             ' goes past 10.
                             Case 10
                                 Label2.Visible = True
@@ -1124,7 +1124,7 @@ Partial Public Class Form2
                                 '#####################################
                                 'SHOW ANSWER WHEN NO MORE GUESSES
                                 '#####################################
-                                Select Case word
+                                Select Case wordLength
                                     Case 1
                                         MessageBox.Show("The word was: " & letterzero, "GAME OVER")
                                     Case 2
@@ -1149,10 +1149,10 @@ Partial Public Class Form2
                                 '#####################################
                                 'RESET GAME WHEN NO MORE GUESSES
                                 '#####################################
-                                guesses = 0
+                                misses = 0
                                 ' Both counters start over, as after a win, so the next miss is
                                 ' counted as the first again.
-                                winner = 0
+                                revealed = 0
                                 Button25.Focus()
                                 AcceptButton = Button25
                                 TextBox1.Clear()
@@ -1236,7 +1236,7 @@ Partial Public Class Form2
     ''' Starts a round with the word that the other player typed in TextBox2.
     ''' </summary>
     Private Sub Button25_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button25.Click
-        word = Len(TextBox2.Text)
+        wordLength = Len(TextBox2.Text)
         letterzero = UCase(Mid(TextBox2.Text, 1, 1))
         letterone = UCase(Mid(TextBox2.Text, 2, 1))
         lettertwo = UCase(Mid(TextBox2.Text, 3, 1))
