@@ -26,7 +26,7 @@ Partial Public Class Form2
         MessageBox.Show("DO NOT USE NUMBERS OR SYMBOLS!", "ONLY USE LETTERS")
     End Sub
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
     End Sub
 End Class
