@@ -1,6 +1,3 @@
-Imports VB = Microsoft.VisualBasic
-Imports System.Data.OleDb
-Imports System.Threading
 Partial Public Class Form2
     Inherits System.Windows.Forms.Form
 

@@ -1,5 +1,3 @@
-Imports VB = Microsoft.VisualBasic
-Imports System.Data.OleDb
 Partial Public Class form20
     'when you run this, you get two targets
     'this is to include wav sounds
