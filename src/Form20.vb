@@ -2,8 +2,8 @@ Partial Public Class form20
     'when you run this, you get two targets
     'this is to include wav sounds
     Dim cursor1 As New Cursor(Application.StartupPath & "\Bullseye.cur")
-    Dim count1 As Integer
-    Dim count2 As Integer
+    Dim label1Hit As Integer
+    Dim label2Hit As Integer
     ''' <summary>
     ''' Counts clicks on the form itself; clicks on a target go to the label and are not counted.
     ''' </summary>
@@ -30,24 +30,24 @@ Partial Public Class form20
     Private Sub Label2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label2.Click
         'if hit registered then the target being hit is painted black!
         Label2.BackColor = Color.Black
-        count2 = 1
+        label2Hit = 1
         Label2.BringToFront()
     End Sub
 
     Private Sub Label1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Label1.BackColor = Color.Black
-        count1 = 1
+        label1Hit = 1
         Label1.BringToFront()
     End Sub
 
     Private Sub form20_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress, Label2.KeyPress, Label1.KeyPress
         ' Keys move the targets only while at least one is unhit; once both are hit, the next key
         ' press declares the shooter the winner.
-        If count1 <> 1 Or count2 <> 1 Then
+        If label1Hit <> 1 Or label2Hit <> 1 Then
             Select Case Asc(e.KeyChar)
                 Case 92
-                    count1 = 1
-                    count2 = 1
+                    label1Hit = 1
+                    label2Hit = 1
                     Label1.BackColor = Color.Black
                     Label2.BackColor = Color.Black
                 ' Only lowercase letters match. The targets move in opposite directions by level
@@ -122,7 +122,7 @@ Partial Public Class form20
         'labels clicked and brought to the front
         Label1.BringToFront()
         Label1.BackColor = Color.Black
-        count1 = 1
+        label1Hit = 1
         'clicking on the target brings this effect
     End Sub
 
@@ -150,8 +150,8 @@ Partial Public Class form20
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         shots = 0
         Me.Button1.Visible = False
-        count1 = 0
-        count2 = 0
+        label1Hit = 0
+        label2Hit = 0
         Label1.BackColor = Color.Red
         Label2.BackColor = Color.Blue
         Label1.Left = 0.5 * Me.Width
