@@ -19,10 +19,8 @@ Partial Public Class form20
     End Sub
 
     Public Sub hit(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label1.DoubleClick, Label2.DoubleClick, Label1.Click, Label2.Click
-        Dim explode As String
-        explode = Application.StartupPath & "\EXPLODE.wav"
         ' Flag 1 plays asynchronously, so input keeps flowing while the sound plays.
-        sndPlaySound(explode, 1)
+        sndPlaySound(Application.StartupPath & "\EXPLODE.wav", 1)
         'plays sound effect for every hit
     End Sub
 
@@ -97,9 +95,7 @@ Partial Public Class form20
     Private Sub form20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Click
         'when you shoot your gun, a sound effect is played!
         shots += 1
-        Dim laser As String
-        laser = Application.StartupPath & "\LASER.wav"
-        sndPlaySound(laser, 1)
+        sndPlaySound(Application.StartupPath & "\LASER.wav", 1)
         'when the shots fired on the form by the shooting player area equals 15, game over...
         If shots = 15 Then
             MessageBox.Show("Running player wins!", "Winner")
