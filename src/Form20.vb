@@ -131,7 +131,7 @@ Partial Public Class form20
         'set value for level for starting up
         Label1.Left = 0.5 * Me.Width
         Label1.Top = Me.Height - 0.5 * Me.Height - Label1.Height
-        Label2.Left = 0.5 * Me.Width - 32
+        Label2.Left = 0.5 * Me.Width - Label2.Width
         Label2.Top = Me.Height - 0.5 * Me.Height - Label1.Height
         Me.Cursor = cursor1
         ' Val reads the number that the answer starts with; a cancelled or non-numeric answer gives
@@ -152,7 +152,7 @@ Partial Public Class form20
         Label2.BackColor = Color.Blue
         Label1.Left = 0.5 * Me.Width
         Label1.Top = Me.Height - 0.5 * Me.Height - Label1.Height
-        Label2.Left = 0.5 * Me.Width - 32
+        Label2.Left = 0.5 * Me.Width - Label2.Width
         Label2.Top = Me.Height - 0.5 * Me.Height - Label1.Height
         Me.Cursor = cursor1
         level = Val(InputBox("Enter level: ", "Level"))
