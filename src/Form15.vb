@@ -21,9 +21,6 @@ Public Class Form15
 
     End Sub
 
-    Dim x As Integer
-    
-
     Private Sub Form15_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Only children already open at load are cascaded; tools opened later are not rearranged
         ' by this call.
